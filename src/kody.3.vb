@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 ''' Holds the fixed serial table that is copied into Form1.poleKoduLT. The module keeps no state of
 ''' its own, so the array on Form1 is the only place the codes live once PlnimSnLT has run.
 ''' </summary>
-Module kody
+Partial Module kody
     'pln' sem nove kody_LT
     Public Sub PlnimSnLT()
         ' Any exception in the block ends the filling at the failing assignment and is swallowed

@@ -2,7 +2,7 @@
 ''' Holds the fixed code table for the LE series. Its only job is to copy literal strings into an
 ''' array on Form1, so it keeps no state of its own.
 ''' </summary>
-Module kody
+Partial Module kody
 
     ''' <summary>
     ''' Fills Form1.poleKoduLE at indexes 1 through 1000 with the LE codes. Index 0 is never

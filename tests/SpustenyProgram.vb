@@ -77,6 +77,12 @@ Public NotInheritable Class SpustenyProgram
                End Function
     End Function
 
+    ''' <summary>Presses a key in a control, as the keyboard does (call on the program's thread).</summary>
+    Public Shared Sub Stiskni(ByVal ovladac As Control, ByVal klavesa As Keys)
+        Dim zprava = Message.Create(ovladac.Handle, &H100, New IntPtr(klavesa), IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ovladac, {zprava})
+    End Sub
+
     Private Shared Function Pole(Of T)(ByVal objekt As Object, ByVal nazev As String) As T
         Dim typ = objekt.GetType()
         While typ.GetField(nazev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) Is Nothing

@@ -7,8 +7,9 @@ Namespace Global.System.Data.OleDb
         Friend ReadOnly Sqlite As Mono.Data.Sqlite.SqliteConnection
 
         Public Sub New(ByVal connectionString As String)
-            Dim retezec As New Common.DbConnectionStringBuilder With {.ConnectionString = connectionString}
-            Sqlite = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & CStr(retezec("Data Source")))
+            Dim zdroj As Object = Nothing
+            Call New Common.DbConnectionStringBuilder With {.ConnectionString = connectionString}.TryGetValue("Data Source", zdroj)
+            Sqlite = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & CStr(zdroj))
         End Sub
 
         Public ReadOnly Property State As ConnectionState

@@ -1,21 +1,6 @@
 Public Class NastaveniTest
     Inherits ProgramTest
 
-    ''' <summary>The shipped template with the given lines replaced, saved in the test's folder.</summary>
-    Private Function SouborNastaveni(ByVal zmeny As Dictionary(Of Integer, String)) As String
-        Dim radky = File.ReadAllLines("setAVP-PC.nvi")
-        For Each zmena In zmeny
-            radky(zmena.Key - 1) = zmena.Value
-        Next
-        Dim cesta = Path.Combine(Docasna, "nastaveni.nvi")
-        File.WriteAllLines(cesta, radky)
-        Return cesta
-    End Function
-
-    Private Shared Sub Otevri(ByVal program As SpustenyProgram, ByVal cesta As String)
-        program.Odpovez(Sub() program.Hlavni.ButtonSlozka.PerformClick(), SpustenyProgram.Souborem(program.Hlavni.OpenFileDialog1, cesta))
-    End Sub
-
     ''' <summary>The controls' values in the layout of the settings file's lines 7 to 18.</summary>
     Private Shared Function Zobrazene(ByVal program As SpustenyProgram) As String
         Return program.Cti(Function()
@@ -44,7 +29,7 @@ Public Class NastaveniTest
                                                                           {17, "06:30;07:35;08:40;09:45;10:50;11:55;12:00"}, {18, "anodel"}})
         Dim program = Spust()
 
-        Otevri(program, cesta)
+        OtevriNastaveni(program, cesta)
 
         Assert.Equal(cesta, program.Cti(Function() program.Hlavni.TextBoxSlozkaCesta.Text))
         Assert.Equal("06|30|False|40|25|15|1010100|06:30;07:35;08:40;09:45;10:50;11:55;12:00|True|False", Zobrazene(program))
@@ -59,7 +44,7 @@ Public Class NastaveniTest
     Public Sub UlozeniZapiseZmenyDoDvacetiRadku()
         Dim cesta = SouborNastaveni(New Dictionary(Of Integer, String) From {{1, "prvni"}, {3, "Euro"}, {20, "posledni"}})
         Dim program = Spust()
-        Otevri(program, cesta)
+        OtevriNastaveni(program, cesta)
 
         program.Udelej(Sub()
                            Dim h = program.Hlavni
@@ -84,7 +69,7 @@ Public Class NastaveniTest
     Public Sub VsemDnumStejnyCasAOtazkaPriZavreni()
         Dim cesta = SouborNastaveni(New Dictionary(Of Integer, String) From {{16, "0000000"}})
         Dim program = Spust()
-        Otevri(program, cesta)
+        OtevriNastaveni(program, cesta)
 
         program.Udelej(Sub()
                            program.Hlavni.ComboBoxHodina.SelectedItem = "19"

@@ -1,20 +1,6 @@
 Public Class RegistraceTest
     Inherits ProgramTest
 
-    ''' <summary>The program thread's registration window (call on that thread).</summary>
-    Private Shared Function Registrace() As FormRegistrace
-        Return Global.AutoVypPC_Admin.My.MyProject.Forms.FormRegistrace
-    End Function
-
-    Private Shared Sub OtevriRegistraci(ByVal program As SpustenyProgram)
-        program.Udelej(Sub() program.Hlavni.RegistraceToolStripMenuItem.PerformClick())
-    End Sub
-
-    Private Shared Function VlozKlic(ByVal program As SpustenyProgram, ByVal klic As String) As String()
-        program.Udelej(Sub() Registrace().Tklic.Text = klic)
-        Return program.Odpovez(Sub() Registrace().BtnVlozitKlic.PerformClick(), SpustenyProgram.Zpravou())
-    End Function
-
     Private Shared Function Zaregistrovano(ByVal program As SpustenyProgram) As Boolean
         Return program.Cti(Function() program.Hlavni.PovoleniProgramu = 1 AndAlso Not program.Hlavni.Lnezaregistrovano.Visible)
     End Function

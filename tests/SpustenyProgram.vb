@@ -40,17 +40,31 @@ Public NotInheritable Class SpustenyProgram
         Dim prectene As New List(Of String)
         Dim beh = Hlavni.BeginInvoke(krok)
         For Each odpoved In odpovedi
-            Dim okno As Form = Nothing
-            Pockej(Function()
-                       okno = Cti(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible))
-                       Return okno IsNot Nothing OrElse beh.IsCompleted
-                   End Function)
+            Dim okno = Modalni(beh, Nothing)
             If okno Is Nothing Then Throw New InvalidOperationException("krok neotevřel další okno")
-            prectene.Add(Cti(Function() odpoved(okno)))
+            Dim precteno As String = Nothing
+            Dim odpovezeno = Hlavni.BeginInvoke(Sub() precteno = odpoved(okno))
+            Dim jine = Modalni(odpovezeno, okno)
+            If jine IsNot Nothing Then Throw New InvalidOperationException("nečekané okno: " & Cti(Function() Zpravou()(jine)))
             Pockej(Function() okno.IsDisposed OrElse Not okno.Visible)
+            prectene.Add(precteno)
         Next
         Hlavni.EndInvoke(beh)
         Return prectene.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Waits for a shown modal window (but the given one) that a running step opens; Nothing once the
+    ''' step has ended, as a step can't end while its window is open.
+    ''' </summary>
+    Private Function Modalni(ByVal beh As IAsyncResult, ByVal krome As Form) As Form
+        Dim okno As Form = Nothing
+        Pockej(Function()
+                   If beh.IsCompleted Then Return True
+                   okno = Cti(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f IsNot krome))
+                   Return okno IsNot Nothing
+               End Function)
+        Return If(beh.IsCompleted, Nothing, okno)
     End Function
 
     ''' <summary>Answers a message box and reads its text.</summary>
@@ -69,8 +83,12 @@ Public NotInheritable Class SpustenyProgram
                End Function
     End Function
 
-    ''' <summary>Types a path into a file dialog and opens it.</summary>
+    ''' <summary>
+    ''' Types a path into a file dialog and opens it. The dialog starts in the file's folder, not in
+    ''' the one that Mono kept from an earlier test.
+    ''' </summary>
     Public Shared Function Souborem(ByVal dialog As FileDialog, ByVal cesta As String) As Func(Of Form, String)
+        dialog.InitialDirectory = Path.GetDirectoryName(cesta)
         Return Function(okno)
                    Pole(Of ComboBox)(dialog, "fileNameComboBox").Text = cesta
                    Return Tlacitkem(dialog, "openSaveButton")(okno)

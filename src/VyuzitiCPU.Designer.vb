@@ -38,8 +38,8 @@ Partial Class VyuzitiCPU
         '
         'PerformanceCounterCPUT
         '
-        Me.PerformanceCounterCPUT.CategoryName = "Procesor"
-        Me.PerformanceCounterCPUT.CounterName = "% času procesoru"
+        Me.PerformanceCounterCPUT.CategoryName = "Processor"
+        Me.PerformanceCounterCPUT.CounterName = "% Processor Time"
         Me.PerformanceCounterCPUT.InstanceName = "_Total"
         '
         'LabelCPUT

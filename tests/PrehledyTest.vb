@@ -64,17 +64,23 @@ Public Class PrehledyTest
                            End Function)
     End Function
 
+    ''' <summary>Starts with a settings file of the given currency (line 3), opens the overviews and chooses the 2014 records.</summary>
+    Private Function Prehledy2014(ByVal mena As String) As SpustenyProgram
+        Dim cestaDB = Databaze("PC.mdb", Zaznamy2014)
+        Dim program = Spust()
+        OtevriNastaveni(program, SouborNastaveni(New Dictionary(Of Integer, String) From {{3, mena}}))
+        OtevriPrehledy(program)
+        VyberDatabazi(program, cestaDB)
+        Return program
+    End Function
+
     Private Shared Function Zamceno(ByVal program As SpustenyProgram) As Boolean()
         Return program.Cti(Function() New Boolean() {Prehled().ButtonZobrazData.Visible, Prehled().RadioButtonDny.Visible, Prehled().RadioButtonMesice.Visible, Prehled().RadioButtonRok.Visible, Prehled().LabelProslaZkusebniLhuta.Visible})
     End Function
 
     <Fact>
     Public Sub DenniPrehled()
-        Dim cestaDB = Databaze("PC.mdb", Zaznamy2014)
-        Dim program = Spust()
-        OtevriNastaveni(program, SouborNastaveni(New Dictionary(Of Integer, String) From {{3, "Kc"}}))
-        OtevriPrehledy(program)
-        VyberDatabazi(program, cestaDB)
+        Dim program = Prehledy2014("Kc")
 
         program.Udelej(Sub()
                            Prehled().DateTimeDatumZkalendare.Value = New Date(2014, 5, 5)
@@ -86,11 +92,7 @@ Public Class PrehledyTest
 
     <Fact>
     Public Sub MesicniARocniPrehledSCeskymMnoznymCislem()
-        Dim cestaDB = Databaze("PC.mdb", Zaznamy2014)
-        Dim program = Spust()
-        OtevriNastaveni(program, SouborNastaveni(New Dictionary(Of Integer, String) From {{3, "Euro"}}))
-        OtevriPrehledy(program)
-        VyberDatabazi(program, cestaDB)
+        Dim program = Prehledy2014("Euro")
         program.Udelej(Sub()
                            Prehled().DateTimeDatumZkalendare.Value = New Date(2014, 5, 20)
                            Prehled().RadioButtonMesice.PerformClick()
@@ -101,7 +103,8 @@ Public Class PrehledyTest
 
         program.Udelej(Sub() Prehled().DateTimeDatumZkalendare.Value = New Date(2014, 6, 1))
         program.Udelej(Sub() Prehled().ButtonZobrazData.PerformClick())
-        Assert.StartsWith("Celkem za 1 den: 0,5kW  (500W)      2,5 €", Zobrazeno(program)(1))
+        Assert.Equal({"6", "Celkem za 1 den: 0,5kW  (500W)      2,5 €                   Teoreticky za rok (12 x 1 den v měsíci):   6 kW     30 Kč",
+                      "Celková doba provozu: 1hod. 00min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
 
         program.Udelej(Sub() Prehled().RadioButtonRok.PerformClick())
         Assert.Equal({"7,6,5,4,3", "Celkem za 5 dní: 3,5kW  (3500W)      17,5 €                   ", "Celková doba provozu: 6hod. 35min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))

@@ -118,8 +118,7 @@ Public Class PrehledyTest
         Assert.Null(program.Cti(Function() Prehled().DataGridView1.DataSource))
         Assert.Equal({True, True, True, True, False}, Zamceno(program))
 
-        program.Udelej(Sub() SpustenyProgram.Stiskni(Prehled().DataGridView1, Keys.Escape))
-        SpustenyProgram.Pockej(Function() program.Cti(Function() Not Application.OpenForms.OfType(Of prehledy)().Any()))
+        program.StiskniEsc(Of prehledy)(Function() Prehled().DataGridView1)
     End Sub
 
     <Fact>

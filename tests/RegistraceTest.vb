@@ -23,8 +23,7 @@ Public Class RegistraceTest
         Assert.Equal(36, deska.Length)
         Assert.Equal(String.Join("-", Enumerable.Range(0, 12).Select(Function(i) prevedena.Substring(6 * i, 6))), program.Cti(Function() Registrace().TSNprogramu.Text))
 
-        program.Udelej(Sub() SpustenyProgram.Stiskni(Registrace().Tklic, Keys.Escape))
-        SpustenyProgram.Pockej(Function() program.Cti(Function() Not Application.OpenForms.OfType(Of FormRegistrace)().Any()))
+        program.StiskniEsc(Of FormRegistrace)(Function() Registrace().Tklic)
     End Sub
 
     <Fact>

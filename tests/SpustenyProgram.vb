@@ -95,10 +95,13 @@ Public NotInheritable Class SpustenyProgram
                End Function
     End Function
 
-    ''' <summary>Presses a key in a control, as the keyboard does (call on the program's thread).</summary>
-    Public Shared Sub Stiskni(ByVal ovladac As Control, ByVal klavesa As Keys)
-        Dim zprava = Message.Create(ovladac.Handle, &H100, New IntPtr(klavesa), IntPtr.Zero)
-        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ovladac, {zprava})
+    ''' <summary>Presses Esc in a control, as the keyboard does, and waits until no window of type T is open.</summary>
+    Public Sub StiskniEsc(Of T As Form)(ByVal ovladac As Func(Of Control))
+        Udelej(Sub()
+                   Dim zprava = Message.Create(ovladac().Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                   GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ovladac(), {zprava})
+               End Sub)
+        Pockej(Function() Cti(Function() Not Application.OpenForms.OfType(Of T)().Any()))
     End Sub
 
     Private Shared Function Pole(Of T)(ByVal objekt As Object, ByVal nazev As String) As T

@@ -3,24 +3,25 @@ Public Class PrehledyTest
 
     ''' <summary>
     ''' The client's records of May 2014: two runs on the 5th and the closing rows (datum ending in
-    ''' " 23:59:59c") of three May days, one June day, one July day and one day of 2013.
+    ''' " 23:59:59c") of three May days, one June day, one July day and one day of 2013. Amounts such as
+    ''' 1,1 or 0,45 have no exact binary form, so a total read in single precision shows its rounding.
     ''' </summary>
     Private Shared ReadOnly Zaznamy2014 As Object()() = {
-        New Object() {1, "05.05.2014 08:00:00", "05.05.2014 10:00:00", 120, 1.25, 6.25},
-        New Object() {2, "05.05.2014 12:00:00", "05.05.2014 12:15:00", 15, 0.25, 1.25},
-        New Object() {3, "05.05.2014 23:59:59c", Nothing, 135, 1.5, 7.5},
-        New Object() {4, "06.05.2014 23:59:59c", Nothing, 65, 0.25, 1.25},
-        New Object() {5, "07.05.2014 23:59:59c", Nothing, 105, 0.75, 3.75},
+        New Object() {1, "05.05.2014 08:00:00", "05.05.2014 10:00:00", 120, 0.9, 4.5},
+        New Object() {2, "05.05.2014 12:00:00", "05.05.2014 12:15:00", 15, 0.2, 1},
+        New Object() {3, "05.05.2014 23:59:59c", Nothing, 135, 1.1, 5.5},
+        New Object() {4, "06.05.2014 23:59:59c", Nothing, 65, 2, 10},
+        New Object() {5, "07.05.2014 23:59:59c", Nothing, 105, 0.45, 2.25},
         New Object() {6, "05.06.2014 23:59:59c", Nothing, 60, 0.5, 2.5},
         New Object() {7, "05.07.2014 23:59:59c", Nothing, 30, 0.5, 2.5},
         New Object() {8, "05.05.2013 23:59:59c", Nothing, 45, 9, 45}}
 
-    ''' <summary>Makes a database file (SQLite, the table casy) with the given rows in the test's folder.</summary>
+    ''' <summary>Makes a database file (SQLite, the table casy as README.md lays it out) with the given rows in the test's folder.</summary>
     Private Function Databaze(ByVal nazev As String, ByVal zaznamy As IEnumerable(Of Object())) As String
         Dim cesta = Path.Combine(Docasna, nazev)
         Using spojeni As New SqliteConnection("Data Source=" & cesta)
             spojeni.Open()
-            Using prikaz As New SqliteCommand("CREATE TABLE casy (ID INTEGER PRIMARY KEY, datum TEXT, casStart TEXT, casStop TEXT, casRozdil REAL, tick INTEGER, provozHod REAL, uzivatel TEXT, spotreba REAL, castka REAL)", spojeni)
+            Using prikaz As New SqliteCommand("CREATE TABLE casy (ID INTEGER PRIMARY KEY, datum TEXT, casStart TEXT, casStop TEXT, casRozdil DOUBLE, tick INTEGER, provozHod DOUBLE, uzivatel TEXT, spotreba DOUBLE, castka DOUBLE)", spojeni)
                 prikaz.ExecuteNonQuery()
             End Using
             For Each zaznam In zaznamy
@@ -87,7 +88,7 @@ Public Class PrehledyTest
                            Prehled().ButtonZobrazData.PerformClick()
                        End Sub)
 
-        Assert.Equal({"3,2,1", "Celkem za den: 1,5kW  (1500W)      7,5 Kč", "Celková doba provozu: 2hod. 15min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
+        Assert.Equal({"3,2,1", "Celkem za den: 1,1kW  (1100W)      5,5 Kč", "Celková doba provozu: 2hod. 15min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
     End Sub
 
     <Fact>
@@ -98,7 +99,7 @@ Public Class PrehledyTest
                            Prehled().RadioButtonMesice.PerformClick()
                        End Sub)
 
-        Assert.Equal({"5,4,3,2,1", "Celkem za 3 dny: 2,5kW  (2500W)      12,5 €                   Teoreticky za rok (12 x 3 dny v měsíci):   30 kW     150 Kč",
+        Assert.Equal({"5,4,3,2,1", "Celkem za 3 dny: 3,55kW  (3550W)      17,75 €                   Teoreticky za rok (12 x 3 dny v měsíci):   42,6 kW     213 Kč",
                       "Celková doba provozu: 5hod. 05min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
 
         program.Udelej(Sub() Prehled().DateTimeDatumZkalendare.Value = New Date(2014, 6, 1))
@@ -107,7 +108,7 @@ Public Class PrehledyTest
                       "Celková doba provozu: 1hod. 00min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
 
         program.Udelej(Sub() Prehled().RadioButtonRok.PerformClick())
-        Assert.Equal({"7,6,5,4,3", "Celkem za 5 dní: 3,5kW  (3500W)      17,5 €                   ", "Celková doba provozu: 6hod. 35min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
+        Assert.Equal({"7,6,5,4,3", "Celkem za 5 dní: 4,55kW  (4550W)      22,75 €                   ", "Celková doba provozu: 6hod. 35min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
     End Sub
 
     <Fact>

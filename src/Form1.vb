@@ -31,6 +31,8 @@ Public Class Form1
             Select Case MsgBox("Chcete uložit změny?", MsgBoxStyle.YesNo, "Uložit?")
                 Case MsgBoxResult.Yes
                     ButtonUlozit.PerformClick()
+                    ' The window closes once the changes are saved; a failed save keeps it open.
+                    e.Cancel = LabelUlozitOtaznik.Visible
                     Exit Sub
 
                 Case MsgBoxResult.No
@@ -764,7 +766,6 @@ Public Class Form1
 
     Private Sub ButtonUlozit_Click(sender As Object, e As EventArgs) Handles ButtonUlozit.Click
         ulozitNastaveni()
-        LabelUlozitOtaznik.Visible = False
     End Sub
 
     Sub ulozitNastaveni()
@@ -850,6 +851,7 @@ Public Class Form1
             PrintLine(2, PoleNastaveni(1) & vbNewLine & PoleNastaveni(2) & vbNewLine & PoleNastaveni(3) & vbNewLine & PoleNastaveni(4) & vbNewLine & PoleNastaveni(5) & vbNewLine & PoleNastaveni(6) & vbNewLine & PoleNastaveni(7) & vbNewLine & PoleNastaveni(8) & vbNewLine & PoleNastaveni(9) & vbNewLine & PoleNastaveni(10) & vbNewLine & PoleNastaveni(11) & vbNewLine & PoleNastaveni(12) & vbNewLine & PoleNastaveni(13) & vbNewLine & PoleNastaveni(14) & vbNewLine & PoleNastaveni(15) & vbNewLine & PoleNastaveni(16) & vbNewLine & PoleNastaveni(17) & vbNewLine & PoleNastaveni(18) & vbNewLine & PoleNastaveni(19) & vbNewLine & PoleNastaveni(20))
 
             FileClose(2)
+            LabelUlozitOtaznik.Visible = False
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -963,9 +965,9 @@ Public Class Form1
 
             Try
                 IO.File.Copy("setAVP-PC.nvi", FolderBrowserDialog1.SelectedPath.ToString + "\AVPsitovenastaveni.nvi")
-            Catch ex As Exception
-            Finally
                 MsgBox("soubor s nastavením vytvořen", MsgBoxStyle.Information)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         End If

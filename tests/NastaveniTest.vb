@@ -69,8 +69,15 @@ Public Class NastaveniTest
     Public Sub VsemDnumStejnyCasAOtazkaPriZavreni()
         Dim cesta = SouborNastaveni(New Dictionary(Of Integer, String) From {{16, "0000000"}})
         Dim program = Spust()
-        OtevriNastaveni(program, cesta)
 
+        program.Udelej(Sub() program.Hlavni.ButtonVsechnyDnyStejne.PerformClick())
+        Dim otazka = program.Odpovez(Sub() program.Hlavni.Close(), SpustenyProgram.Zpravou(DialogResult.Yes), SpustenyProgram.Zpravou())
+
+        Assert.Equal("Chcete uložit změny?", otazka(0))
+        Assert.NotEmpty(otazka(1))
+        Assert.True(program.Cti(Function() program.Hlavni.Visible AndAlso program.Hlavni.LabelUlozitOtaznik.Visible))
+
+        OtevriNastaveni(program, cesta)
         program.Udelej(Sub()
                            program.Hlavni.ComboBoxHodina.SelectedItem = "19"
                            program.Hlavni.ComboBoxMinuta.SelectedItem = "15"
@@ -80,13 +87,15 @@ Public Class NastaveniTest
         Assert.Equal("19|15|True|10|60|5|1111111|19:15;19:15;19:15;19:15;19:15;19:15;19:15|True|False", Zobrazene(program))
         Assert.True(program.Cti(Function() program.Hlavni.LabelUlozitOtaznik.Visible))
 
-        Dim otazka = program.Odpovez(Sub() program.Hlavni.Close(), SpustenyProgram.Zpravou(DialogResult.Yes))
+        otazka = program.Odpovez(Sub() program.Hlavni.Close(), SpustenyProgram.Zpravou(DialogResult.Yes))
 
         Assert.Equal({"Chcete uložit změny?"}, otazka)
         Assert.Equal("19:15;19:15;19:15;19:15;19:15;19:15;19:15", File.ReadAllLines(cesta)(16))
-        Assert.True(program.Cti(Function() program.Hlavni.Visible AndAlso Not program.Hlavni.LabelUlozitOtaznik.Visible))
+        Assert.True(program.Hlavni.IsDisposed)
 
         Dim ulozeny = File.ReadAllText(cesta)
+        program = Spust()
+        OtevriNastaveni(program, cesta)
         program.Udelej(Sub()
                            program.Hlavni.CheckBoxNe.Checked = False
                            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(program.Hlavni.CheckBoxNe, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
@@ -110,6 +119,13 @@ Public Class NastaveniTest
 
         Assert.Equal({Nothing, "soubor s nastavením vytvořen"}, zpravy)
         Assert.Equal(File.ReadAllBytes("setAVP-PC.nvi"), File.ReadAllBytes(Path.Combine(Docasna, "AVPsitovenastaveni.nvi")))
+
+        File.WriteAllText(Path.Combine(Docasna, "AVPsitovenastaveni.nvi"), "upraveny")
+        zpravy = program.Odpovez(Sub() program.Hlavni.ButtonZkopirovatVzor.PerformClick(),
+                                 SpustenyProgram.Tlacitkem(program.Hlavni.FolderBrowserDialog1, "okButton"), SpustenyProgram.Zpravou())
+
+        Assert.NotEqual("soubor s nastavením vytvořen", zpravy(1))
+        Assert.Equal("upraveny", File.ReadAllText(Path.Combine(Docasna, "AVPsitovenastaveni.nvi")))
     End Sub
 
 End Class

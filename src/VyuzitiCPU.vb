@@ -9,7 +9,9 @@ Public Class VyuzitiCPU
             Me.ProgressBarCPUT.Value = CInt(Me.PerformanceCounterCPUT.NextValue)
             Me.LabelCPUT.Text = Me.ProgressBarCPUT.Value.ToString & "%"
         Catch ex As Exception
-
+            ' A counter that can't be read stops the refresh and says why, rather than showing 0%.
+            Me.TimerCPUT.Enabled = False
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -193,15 +193,18 @@ Public Class prehledy
             DnyZCelkuDatabaze = 0
             TickyZCelkuDatabaze = 0
 
-            While dotaz2.Read
-                DnyZCelkuDatabaze = DnyZCelkuDatabaze + 1
-                ' A NULL in tick, spotreba or castka makes the addition throw, and the error ends
-                ' up in the message box of ButtonZobrazData_Click.
-                TickyZCelkuDatabaze += dotaz2("tick")
-                hodinyCelkemZaInterval += dotaz2("spotreba")
-                cenaCelkemKcZaInterval += dotaz2("castka")
-            End While
-            spojeniDB.Close()
+            Try
+                While dotaz2.Read
+                    DnyZCelkuDatabaze = DnyZCelkuDatabaze + 1
+                    ' A NULL in tick, spotreba or castka makes the addition throw; the connection
+                    ' is closed, and the error ends up in the message box of ButtonZobrazData_Click.
+                    TickyZCelkuDatabaze += dotaz2("tick")
+                    hodinyCelkemZaInterval += dotaz2("spotreba")
+                    cenaCelkemKcZaInterval += dotaz2("castka")
+                End While
+            Finally
+                spojeniDB.Close()
+            End Try
 
             PrevodTickNaCas2()
 
@@ -246,7 +249,7 @@ Public Class prehledy
             roceniCelkemCastkaZaInterval = 12 * cenaCelkemKcZaInterval
 
             If RadioButtonMesice.Checked = True Then
-                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & hodinyCelkemZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaDenoMesice & "                   Teoreticky za rok (12 x " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & " v měsíci):   " & roceniCelkemWZaInterval & " kW     " & roceniCelkemCastkaZaInterval & " Kč"
+                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & hodinyCelkemZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaDenoMesice & "                   Teoreticky za rok (12 x " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & " v měsíci):   " & roceniCelkemWZaInterval & " kW     " & roceniCelkemCastkaZaInterval & " " & posilanaDenoMesice
                 LabelDobaProvozu.Text = "Celková doba provozu: " & hodinyZticku2 & "hod. " & minutyZticku2 & "min.  (od půlnoci do půlnoci)"
             End If
 

@@ -99,12 +99,12 @@ Public Class PrehledyTest
                            Prehled().RadioButtonMesice.PerformClick()
                        End Sub)
 
-        Assert.Equal({"5,4,3,2,1", "Celkem za 3 dny: 3,55kW  (3550W)      17,75 €                   Teoreticky za rok (12 x 3 dny v měsíci):   42,6 kW     213 Kč",
+        Assert.Equal({"5,4,3,2,1", "Celkem za 3 dny: 3,55kW  (3550W)      17,75 €                   Teoreticky za rok (12 x 3 dny v měsíci):   42,6 kW     213 €",
                       "Celková doba provozu: 5hod. 05min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
 
         program.Udelej(Sub() Prehled().DateTimeDatumZkalendare.Value = New Date(2014, 6, 1))
         program.Udelej(Sub() Prehled().ButtonZobrazData.PerformClick())
-        Assert.Equal({"6", "Celkem za 1 den: 0,5kW  (500W)      2,5 €                   Teoreticky za rok (12 x 1 den v měsíci):   6 kW     30 Kč",
+        Assert.Equal({"6", "Celkem za 1 den: 0,5kW  (500W)      2,5 €                   Teoreticky za rok (12 x 1 den v měsíci):   6 kW     30 €",
                       "Celková doba provozu: 1hod. 00min.  (od půlnoci do půlnoci)"}, Zobrazeno(program))
 
         program.Udelej(Sub() Prehled().RadioButtonRok.PerformClick())

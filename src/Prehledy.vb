@@ -153,9 +153,9 @@ Public Class prehledy
     Public Sub NactiDataProLabely()
         If Len(CestaDB) > 3 Then
             Dim cenaCelkemKcZaInterval As Double
-            Dim hodinyCelkemZaInterval As Double
+            Dim spotrebaCelkemKWZaInterval As Double
             Dim spotrebaCelkemWZaInterval As Double
-            Dim posilanaDenoMesice As String
+            Dim posilanaMena As String
             Dim spojeniDB As New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & CestaDB)
             Dim sqlPrikaz As OleDbCommand
             Dim sqlRetez As String
@@ -164,7 +164,7 @@ Public Class prehledy
 
             DataSetMujProLabely.Clear()
 
-            hodinyCelkemZaInterval = 0
+            spotrebaCelkemKWZaInterval = 0
             cenaCelkemKcZaInterval = 0
 
             If RadioButtonRok.Checked = True Then
@@ -199,7 +199,7 @@ Public Class prehledy
                     ' A NULL in tick, spotreba or castka makes the addition throw; the connection
                     ' is closed, and the error ends up in the message box of ButtonZobrazData_Click.
                     TickyZCelkuDatabaze += dotaz2("tick")
-                    hodinyCelkemZaInterval += dotaz2("spotreba")
+                    spotrebaCelkemKWZaInterval += dotaz2("spotreba")
                     cenaCelkemKcZaInterval += dotaz2("castka")
                 End While
             Finally
@@ -209,19 +209,19 @@ Public Class prehledy
             PrevodTickNaCas2()
 
             spotrebaCelkemWZaInterval = 0
-            spotrebaCelkemWZaInterval = hodinyCelkemZaInterval * 1000
+            spotrebaCelkemWZaInterval = spotrebaCelkemKWZaInterval * 1000
 
-            posilanaDenoMesice = ""
+            posilanaMena = ""
             ' Any value other than "Kc" or "Euro" leaves the currency text empty.
             Select Case Form1.PoleNastaveni(3)
                 Case "Kc"
-                    posilanaDenoMesice = "Kč"
+                    posilanaMena = "Kč"
                 Case "Euro"
-                    posilanaDenoMesice = "€"
+                    posilanaMena = "€"
             End Select
 
             If RadioButtonDny.Checked = True Then
-                LabelCelkemZa.Text = "Celkem za den: " & hodinyCelkemZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaDenoMesice
+                LabelCelkemZa.Text = "Celkem za den: " & spotrebaCelkemKWZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaMena
                 LabelDobaProvozu.Text = "Celková doba provozu: " & hodinyZticku2 & "hod. " & minutyZticku2 & "min.  (od půlnoci do půlnoci)"
             End If
 
@@ -242,19 +242,19 @@ Public Class prehledy
             End Select
 
             'ROCNI DOPOC A VYPIS
-            Dim roceniCelkemWZaInterval As Double = 0      ' roce kilowathodiny * 12, zatim jen rocni
+            Dim roceniCelkemKWZaInterval As Double = 0      ' roce kilowathodiny * 12, zatim jen rocni
             ' Twelve times the month total, e.g. 10 kW gives 120.
-            roceniCelkemWZaInterval = 12 * hodinyCelkemZaInterval
+            roceniCelkemKWZaInterval = 12 * spotrebaCelkemKWZaInterval
             Dim roceniCelkemCastkaZaInterval As Double = 0
             roceniCelkemCastkaZaInterval = 12 * cenaCelkemKcZaInterval
 
             If RadioButtonMesice.Checked = True Then
-                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & hodinyCelkemZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaDenoMesice & "                   Teoreticky za rok (12 x " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & " v měsíci):   " & roceniCelkemWZaInterval & " kW     " & roceniCelkemCastkaZaInterval & " " & posilanaDenoMesice
+                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & spotrebaCelkemKWZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaMena & "                   Teoreticky za rok (12 x " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & " v měsíci):   " & roceniCelkemKWZaInterval & " kW     " & roceniCelkemCastkaZaInterval & " " & posilanaMena
                 LabelDobaProvozu.Text = "Celková doba provozu: " & hodinyZticku2 & "hod. " & minutyZticku2 & "min.  (od půlnoci do půlnoci)"
             End If
 
             If RadioButtonRok.Checked = True Then
-                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & hodinyCelkemZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaDenoMesice & "                   "
+                LabelCelkemZa.Text = "Celkem za " & DnyZCelkuDatabaze & " " & posilanaDenoChDny & ": " & spotrebaCelkemKWZaInterval & "kW  (" & spotrebaCelkemWZaInterval & "W)      " & cenaCelkemKcZaInterval & " " & posilanaMena & "                   "
                 LabelDobaProvozu.Text = "Celková doba provozu: " & hodinyZticku2 & "hod. " & minutyZticku2 & "min.  (od půlnoci do půlnoci)"
             End If
 
